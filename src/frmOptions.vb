@@ -14,6 +14,7 @@ Public Class frmOptions
     ''' </summary>
     Private Sub Form1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         UnhookKeyboard()
+        ctl_NotifyIcon.Visible = False
 
     End Sub
 
