@@ -1,10 +1,10 @@
 Public Class frmOptions
 
     ''' <summary>
-    ''' The form only hosts the tray icon, so it is hidden at once and the user sees only the icon.
+    ''' The form only hosts the tray icon, so it is hidden right after it is first shown, and the user sees only the icon.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Hide()
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
         myInitializeApp()
         HookKeyboard()
     End Sub

@@ -21,6 +21,8 @@ Public Class WinKeyBlockerTests
         My.Settings.DisableLeftWindowsKey = False
         Dim form As New frmOptions
         form.Show()
+        Application.DoEvents()
+        Assert.False(form.Visible)
         Assert.False(form.ctl_LeftWindowsKeyToolStripMenuItem.Checked)
         Assert.True(form.ctl_RightWindowsKeyToolStripMenuItem.Checked)
         Assert.True(form.ctl_RegisterToolStripMenuItem.Available)
