@@ -1,5 +1,5 @@
 ''' <summary>
-''' One test a job of the tray menu, through the program's own forms. Each starts from the default
+''' Tests of the tray menu's items, through the program's own forms. Each starts from the default
 ''' settings, and each tray form is closed again, as Exit does, so its icon is hidden before the end.
 ''' </summary>
 Public Class WinKeyBlockerTests
